@@ -1,0 +1,17 @@
+Public Class frmMainTests
+    Private Function ClickOK(strBirthday As String) As ListBox.ObjectCollection
+        Dim frm As New frmMain
+        frm.Show()
+        frm.Controls("txtBirthday").Text = strBirthday
+        DirectCast(frm.Controls("btnOK"), Button).PerformClick()
+        Return DirectCast(frm.Controls("lstDateInfo"), ListBox).Items
+    End Function
+
+    <Fact>
+    Public Sub OKListsTheBirthdaysDates()
+        Dim lngDays As Long = (Today - #3/15/1990#).Days
+        Assert.Equal(New Object() {#3/15/1990#, Today, FormatDateTime(Today, DateFormat.LongDate), lngDays, Today.AddDays(lngDays)},
+                     ClickOK("03/15/1990").Cast(Of Object).ToArray())
+    End Sub
+
+End Class
