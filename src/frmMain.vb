@@ -3,7 +3,10 @@ Public Class frmMain
         e As System.EventArgs) Handles btnOK.Click
         Dim datBirthday As Date = #12/16/1986#
 
-        ' Throws InvalidCastException when the masked text is not a valid date.
+        If Not IsDate(txtBirthday.Text) Then
+            MsgBox("Please enter a valid date.")
+            Exit Sub
+        End If
         datBirthday = txtBirthday.Text
         lstDateInfo.Items.Add(datBirthday)
 

@@ -14,4 +14,17 @@ Public Class frmMainTests
                      ClickOK("03/15/1990").Cast(Of Object).ToArray())
     End Sub
 
+    <Fact>
+    Public Sub OKWithAnEmptyBirthdayShowsAMessageAndListsNothing()
+        Dim blnShown As Boolean
+        Dim tmrClose As New Timer With {.Interval = 200, .Enabled = True}
+        AddHandler tmrClose.Tick, Sub()
+                                      For Each frm As Form In Application.OpenForms
+                                          If Not TypeOf frm Is frmMain Then blnShown = True : frm.Close() : Exit For
+                                      Next
+                                  End Sub
+        Assert.Empty(ClickOK(""))
+        tmrClose.Dispose()
+        Assert.True(blnShown)
+    End Sub
 End Class
